@@ -1,0 +1,43 @@
+Imports Npgsql
+
+' Forms share Mono's one X11 connection: the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The database zeitabrechnung_test, which tools/test.sh makes anew with the sample data of
+''' src/Datenbank/beispiel.sql.
+''' </summary>
+Public Module Testdatenbank
+    Public Const Verbindung As String = "Host=127.0.0.1;Port=5433;Database=zeitabrechnung_test;Username=zeitabrechnung"
+    Public ReadOnly Musterstadt As New Guid("7d0b4c8e-2f5a-4e61-9a3b-1c2d3e4f5a01")
+    Public ReadOnly Beispielheim As New Guid("7d0b4c8e-2f5a-4e61-9a3b-1c2d3e4f5a02")
+    ''' <summary>Room 046 in building A0, floor EG, of Musterstadt.</summary>
+    Public ReadOnly Raum046 As New Guid("5e1a0000-0000-4000-8000-000000000002")
+
+    ''' <summary>
+    ''' Points the program at the test database, with the default settings and no booked times.
+    ''' </summary>
+    Public Sub Vorbereiten()
+        Global.Zeitabrechnung.My.MySettings.Default.Reset()
+        Global.Zeitabrechnung.My.MySettings.Default("ZeitenConnectionString") = Verbindung
+        Ausfuehren("DELETE FROM zeiten")
+    End Sub
+
+    Public Function Ausfuehren(ByVal sql As String) As Object
+        Using verbindung As New NpgsqlConnection(Testdatenbank.Verbindung)
+            verbindung.Open()
+            Using befehl As New NpgsqlCommand(sql, verbindung)
+                Return befehl.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Shows the form and lets its Load and Shown events run.
+    ''' </summary>
+    Public Function Zeigen(Of T As Form)(ByVal form As T) As T
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+End Module
