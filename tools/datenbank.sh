@@ -6,13 +6,13 @@ set -e
 cd "$(dirname "$0")/.."
 db=${1:-zeitabrechnung}
 bin=$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -1)
-daten=.pgdata
+daten=$PWD/.pgdata
 mkdir -p $daten
 if [ "$(id -u)" = 0 ]; then
     # PostgreSQL does not run as root, but as the user postgres, which may not reach the checkout.
     chown postgres $daten
-    runuser -u postgres -- test -w $daten || daten=/var/lib/postgresql/zeitabrechnung
-    als="runuser -u postgres --"
+    als="env -C / runuser -u postgres --"
+    $als test -w $daten || daten=/var/lib/postgresql/zeitabrechnung
 fi
 [ -f $daten/PG_VERSION ] || $als "$bin/initdb" -D $daten -U postgres --auth=trust >/dev/null
 $als "$bin/pg_ctl" -D $daten status >/dev/null ||
