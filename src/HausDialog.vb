@@ -37,6 +37,8 @@ Public Class HausDialog
 
     Private Sub HausDialog_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.HaeuserTableAdapter.Fill(Me.ZeitenDataSet.haeuser)
+        ' Rows filled after binding leave the box unselected under Mono while it shows the first house.
+        HausComboBox.SelectedIndex = HaeuserBindingSource.Position
 
     End Sub
 End Class

@@ -89,7 +89,7 @@ Public Class MainForm
 
         ' EtageSetzen and RaumSetzen read the saved PGebaeude and PEtage rather than the combo
         ' boxes. Each box must be validated before the next list is loaded.
-        My.Settings.PGebaeude = GebaeudeComboBox.SelectedText
+        My.Settings.PGebaeude = GebaeudeComboBox.Text
         My.Settings.Save()
 
     End Sub
@@ -103,7 +103,7 @@ Public Class MainForm
     End Sub
     Private Sub EtageComboBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles EtageComboBox.Validated
 
-        My.Settings.PEtage = EtageComboBox.SelectedText
+        My.Settings.PEtage = EtageComboBox.Text
         My.Settings.Save()
 
     End Sub

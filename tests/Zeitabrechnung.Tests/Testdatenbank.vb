@@ -40,4 +40,18 @@ Public Module Testdatenbank
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>
+    ''' Runs aktion on the dialog of type T that the next step opens, once its modal loop is idle.
+    ''' </summary>
+    Public Sub ImDialog(Of T As Form)(ByVal aktion As Action(Of T))
+        Dim warten As EventHandler = Nothing
+        warten = Sub()
+                     Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                     If dialog Is Nothing Then Return
+                     RemoveHandler Application.Idle, warten
+                     aktion(dialog)
+                 End Sub
+        AddHandler Application.Idle, warten
+    End Sub
 End Module
