@@ -12,7 +12,7 @@ bash tools/datenbank.sh zeitabrechnung_test neu
 dotnet build tests/Zeitabrechnung.Tests
 log=$(mktemp)
 # Mono keeps My.Settings in user.config under XDG_DATA_HOME: the tests start from the defaults.
-XDG_DATA_HOME=$(mktemp -d) xvfb-run -a dotnet test --no-build tests/Zeitabrechnung.Tests 2>&1 | tee "$log" || true
+XDG_DATA_HOME=$(mktemp -d) timeout -k 30 1200 xvfb-run -a dotnet test --no-build tests/Zeitabrechnung.Tests 2>&1 | tee "$log" || true
 summe=$(grep -Eo "Failed: +[0-9]+, Passed: +[0-9]+" "$log" | tail -1)
 failed=$(echo "$summe" | grep -Eo "Failed: +[0-9]+" | grep -Eo "[0-9]+")
 passed=$(echo "$summe" | grep -Eo "Passed: +[0-9]+" | grep -Eo "[0-9]+")

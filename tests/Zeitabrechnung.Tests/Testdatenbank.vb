@@ -54,4 +54,27 @@ Public Module Testdatenbank
                  End Sub
         AddHandler Application.Idle, warten
     End Sub
+
+    ''' <summary>
+    ''' Shows MainForm with its real clock stopped and room 112 (A0, 1.OG) chosen, as a user does who
+    ''' goes through building, floor and room and back to the floor box.
+    ''' </summary>
+    Public Function MitRaum() As Global.Zeitabrechnung.MainForm
+        Dim haupt = Zeigen(New Global.Zeitabrechnung.MainForm)
+        haupt.PruefTimer.Stop()
+        haupt.EtageComboBox.Focus()
+        haupt.RaumComboBox.Focus()
+        haupt.EtageComboBox.Focus()
+        Return haupt
+    End Function
+
+    ''' <summary>
+    ''' Lets PruefTimer fire n times.
+    ''' </summary>
+    Public Sub Ticken(ByVal haupt As Global.Zeitabrechnung.MainForm, ByVal n As Integer)
+        Dim tick = GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For i As Integer = 1 To n
+            tick.Invoke(haupt.PruefTimer, {EventArgs.Empty})
+        Next
+    End Sub
 End Module
