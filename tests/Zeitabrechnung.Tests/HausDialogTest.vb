@@ -5,16 +5,12 @@ Public Class HausDialogTest
         Vorbereiten()
     End Sub
 
-    Private Shared Function Gebaeude(ByVal haupt As MainForm) As IEnumerable(Of Object)
-        Return haupt.GebaeudeComboBox.Items.Cast(Of DataRowView).Select(Function(r) r("gebaeude"))
-    End Function
-
     <Fact>
     Public Sub GewaehltesHausWirdGespeichertUndMitSeinenGebaeudenGezeigt()
         Using haupt = Zeigen(New MainForm)
-            Dim haeuser As Object() = Nothing
+            Dim haeuser As String() = Nothing
             ImDialog(Of HausDialog)(Sub(dialog)
-                                        haeuser = dialog.HausComboBox.Items.Cast(Of DataRowView).Select(Function(r) r("haus")).ToArray()
+                                        haeuser = Eintraege(dialog.HausComboBox).ToArray()
                                         dialog.HausComboBox.SelectedIndex = 0
                                         dialog.OK_Button.PerformClick()
                                     End Sub)
@@ -23,7 +19,7 @@ Public Class HausDialogTest
             Assert.Equal({"Klinik Beispielheim", "Krh. Musterstadt"}, haeuser)
             Assert.Equal(Beispielheim, Global.Zeitabrechnung.My.MySettings.Default.PHaus)
             Assert.Equal("Klinik Beispielheim", haupt.HausToolStripLabel.Text)
-            Assert.Equal({"H"}, Gebaeude(haupt))
+            Assert.Equal({"H"}, Eintraege(haupt.GebaeudeComboBox))
         End Using
     End Sub
 
@@ -47,7 +43,7 @@ Public Class HausDialogTest
 
             Assert.Equal(Musterstadt, Global.Zeitabrechnung.My.MySettings.Default.PHaus)
             Assert.Equal("Krh. Musterstadt", haupt.HausToolStripLabel.Text)
-            Assert.Equal({"A0", "B1"}, Gebaeude(haupt))
+            Assert.Equal({"A0", "B1"}, Eintraege(haupt.GebaeudeComboBox))
         End Using
     End Sub
 End Class

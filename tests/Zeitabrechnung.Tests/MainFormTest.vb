@@ -7,7 +7,7 @@ Public Class MainFormTest
     Public Sub StartZeigtGespeichertesHausUndSeineGebaeude()
         Using haupt = Zeigen(New Global.Zeitabrechnung.MainForm)
             Assert.Equal("Krh. Musterstadt", haupt.HausToolStripLabel.Text)
-            Assert.Equal({"A0", "B1"}, haupt.GebaeudeComboBox.Items.Cast(Of DataRowView).Select(Function(r) r("gebaeude")))
+            Assert.Equal({"A0", "B1"}, Eintraege(haupt.GebaeudeComboBox))
             Assert.False(haupt.StartButton.Enabled)
             Assert.False(haupt.PauseButton.Enabled)
             Assert.False(haupt.EndeButton.Enabled)

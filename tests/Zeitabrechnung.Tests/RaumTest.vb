@@ -13,10 +13,6 @@ Public Class RaumTest
         box.SelectionLength = 0
     End Sub
 
-    Private Shared Function Eintraege(ByVal box As ComboBox) As IEnumerable(Of String)
-        Return box.Items.Cast(Of DataRowView).Select(Function(r) box.GetItemText(r))
-    End Function
-
     <Fact>
     Public Sub GebaeudeUndEtageFuehrenZuIhrenRaeumenUndDerSapNummer()
         Using haupt = Zeigen(New MainForm)

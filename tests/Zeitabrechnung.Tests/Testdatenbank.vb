@@ -11,8 +11,6 @@ Public Module Testdatenbank
     Public Const Verbindung As String = "Host=127.0.0.1;Port=5433;Database=zeitabrechnung_test;Username=zeitabrechnung"
     Public ReadOnly Musterstadt As New Guid("7d0b4c8e-2f5a-4e61-9a3b-1c2d3e4f5a01")
     Public ReadOnly Beispielheim As New Guid("7d0b4c8e-2f5a-4e61-9a3b-1c2d3e4f5a02")
-    ''' <summary>Room 046 in building A0, floor EG, of Musterstadt.</summary>
-    Public ReadOnly Raum046 As New Guid("5e1a0000-0000-4000-8000-000000000002")
 
     ''' <summary>
     ''' Points the program at the test database, with the default settings and no booked times.
@@ -39,6 +37,13 @@ Public Module Testdatenbank
         form.Show()
         Application.DoEvents()
         Return form
+    End Function
+
+    ''' <summary>
+    ''' The entries of a bound box as it shows them.
+    ''' </summary>
+    Public Function Eintraege(ByVal box As ComboBox) As IEnumerable(Of String)
+        Return box.Items.Cast(Of Object).Select(Function(r) box.GetItemText(r))
     End Function
 
     ''' <summary>
