@@ -44,6 +44,7 @@ Public Class MainForm
         Zeit.KHausID = HausID
         Zeit.RaumID = RaumID
         Dim zeitdialog = Zeit.ShowDialog
+        Zeit.Dispose()
 
         If zeitdialog = Windows.Forms.DialogResult.OK Then
             ' Only OK clears the minutes. After Cancel the count stays, so the next Ende passes
@@ -112,6 +113,7 @@ Public Class MainForm
     End Sub
 
     Private Sub RaumComboBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles RaumComboBox.Validated
+        If RaumComboBox.SelectedValue Is Nothing Then Return
         My.Settings.PRaumID = CType(RaumComboBox.SelectedValue, Guid)
         My.Settings.Save()
         StartButton.Enabled = True
@@ -119,8 +121,9 @@ Public Class MainForm
     End Sub
 
     Private Sub RaumComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles RaumComboBox.Leave
-        ' SelectedValue comes from the "id" column bound in RaumSetzen, so this cast needs a room
-        ' to be selected.
+        ' SelectedValue comes from the "id" column bound in RaumSetzen; with no room selected, e.g.
+        ' in an empty list, the previous room stays.
+        If RaumComboBox.SelectedValue Is Nothing Then Return
         RaumID = CType(RaumComboBox.SelectedValue, Guid)
         Debug.Print("RaumID: " & RaumID.ToString)
         Dim AbfrageSAP As New ZeitenDataSet

@@ -44,9 +44,9 @@ Public Class ZeitenDialog
     End Property
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Speichern()
-        ' Speichern reports its own errors in a message box, so OK is returned even if nothing was
-        ' saved.
+        ' Speichern reports its own errors in a message box; the dialog then stays open, so the
+        ' minutes are not lost.
+        If Not Speichern() Then Return
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -79,7 +79,7 @@ Public Class ZeitenDialog
 
     End Sub
 
-    Private Sub Speichern()
+    Private Function Speichern() As Boolean
         Dim ZeitenDaten As New ZeitenDataSet
         Dim EintragTabelle As New ZeitenDataSetTableAdapters.zeitenTableAdapter
         Dim ZeitenReihe As ZeitenDataSet.zeitenRow
@@ -97,11 +97,13 @@ Public Class ZeitenDialog
             End With
             ZeitenDaten.zeiten.Rows.Add(ZeitenReihe)
             EintragTabelle.Update(ZeitenDaten)
+            Return True
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
+            Return False
         End Try
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' Reads the three inputs into fields; text that does not convert falls back to 0 travel, 0

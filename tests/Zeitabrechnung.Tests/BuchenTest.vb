@@ -68,6 +68,24 @@ Public Class BuchenTest
     End Sub
 
     <Fact>
+    Public Sub OkOhneDatenbankMeldetDenFehlerUndLaesstDenDialogOffen()
+        Using haupt = MitRaum()
+            Dim offen As Boolean
+            Beenden(haupt, Sub(dialog)
+                               Global.Zeitabrechnung.My.MySettings.Default("ZeitenConnectionString") = Verbindung.Replace("_test", "_fehlt")
+                               Testdatenbank.ImDialog(Of Form)(Sub(meldung) meldung.Close())
+                               dialog.OK_Button.PerformClick()
+                               offen = dialog.Visible
+                               dialog.Cancel_Button.PerformClick()
+                           End Sub)
+
+            Assert.True(offen)
+            Ticken(haupt, 1)
+            Assert.Equal("68", haupt.ZeitToolStripStatusLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AbbrechenBuchtNichtsUndBehaeltDieMinuten()
         Using haupt = MitRaum()
             Beenden(haupt, Sub(dialog) dialog.Cancel_Button.PerformClick())

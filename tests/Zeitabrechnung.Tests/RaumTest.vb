@@ -32,4 +32,16 @@ Public Class RaumTest
             Assert.Equal(New Guid("5e1a0000-0000-4000-8000-000000000004"), gespeichert.PRaumID)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub OhneRaumBleibtStartAusUndKeineSapNummer()
+        Using haupt = Zeigen(New MainForm)
+            haupt.RaumComboBox.Focus()
+            Assert.Empty(Eintraege(haupt.RaumComboBox))
+
+            haupt.EtageComboBox.Focus()
+            Assert.False(haupt.StartButton.Enabled)
+            Assert.Equal("", haupt.SAPToolStripLabel.Text)
+        End Using
+    End Sub
 End Class

@@ -47,12 +47,13 @@ Public Module Testdatenbank
     End Function
 
     ''' <summary>
-    ''' Runs aktion on the dialog of type T that the next step opens, once its modal loop is idle.
+    ''' Runs aktion on the dialog of type T that the next step opens, once its modal loop is idle; with
+    ''' T Form, on the last opened form, such as a message box.
     ''' </summary>
     Public Sub ImDialog(Of T As Form)(ByVal aktion As Action(Of T))
         Dim warten As EventHandler = Nothing
         warten = Sub()
-                     Dim dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                     Dim dialog = Application.OpenForms.OfType(Of T)().LastOrDefault()
                      If dialog Is Nothing Then Return
                      RemoveHandler Application.Idle, warten
                      aktion(dialog)
