@@ -28,7 +28,7 @@ Partial Class ZeitenDialog
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
-        Me.RaumarttLabel = New System.Windows.Forms.Label()
+        Me.RaumartLabel = New System.Windows.Forms.Label()
         Me.HausLabel = New System.Windows.Forms.Label()
         Me.SAPNrLabel = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
@@ -148,7 +148,7 @@ Partial Class ZeitenDialog
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 16.66667!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 16.66667!))
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 16.66667!))
-        Me.TableLayoutPanel3.Controls.Add(Me.RaumarttLabel, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.RaumartLabel, 0, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.HausLabel, 0, 0)
         Me.TableLayoutPanel3.Controls.Add(Me.SAPNrLabel, 2, 0)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
@@ -160,18 +160,18 @@ Partial Class ZeitenDialog
         Me.TableLayoutPanel3.Size = New System.Drawing.Size(423, 53)
         Me.TableLayoutPanel3.TabIndex = 0
         '
-        'RaumarttLabel
+        'RaumartLabel
         '
-        Me.RaumarttLabel.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.RaumarttLabel.AutoSize = True
-        Me.TableLayoutPanel3.SetColumnSpan(Me.RaumarttLabel, 2)
-        Me.RaumarttLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RaumarttLabel.Location = New System.Drawing.Point(3, 31)
-        Me.RaumarttLabel.MinimumSize = New System.Drawing.Size(10, 0)
-        Me.RaumarttLabel.Name = "RaumarttLabel"
-        Me.RaumarttLabel.Size = New System.Drawing.Size(10, 16)
-        Me.RaumarttLabel.TabIndex = 2
-        Me.RaumarttLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.RaumartLabel.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.RaumartLabel.AutoSize = True
+        Me.TableLayoutPanel3.SetColumnSpan(Me.RaumartLabel, 2)
+        Me.RaumartLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RaumartLabel.Location = New System.Drawing.Point(3, 31)
+        Me.RaumartLabel.MinimumSize = New System.Drawing.Size(10, 0)
+        Me.RaumartLabel.Name = "RaumartLabel"
+        Me.RaumartLabel.Size = New System.Drawing.Size(10, 16)
+        Me.RaumartLabel.TabIndex = 2
+        Me.RaumartLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'HausLabel
         '
@@ -511,7 +511,7 @@ Partial Class ZeitenDialog
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents SAPNrLabel As System.Windows.Forms.Label
-    Friend WithEvents RaumarttLabel As System.Windows.Forms.Label
+    Friend WithEvents RaumartLabel As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As System.Windows.Forms.Label

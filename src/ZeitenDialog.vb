@@ -63,7 +63,7 @@ Public Class ZeitenDialog
         RaumTable.Fill(RaumDaten.AbfrageHausID, _RaumID)
         ' Index 0 needs the room query to return a row; an unknown RaumID throws here during Load.
         SAPNrLabel.Text = RaumDaten.AbfrageHausID(0).sapnr
-        RaumarttLabel.Text = RaumDaten.AbfrageHausID(0).raumart
+        RaumartLabel.Text = RaumDaten.AbfrageHausID(0).raumart
 
         PZeitLabel.Text = PZeit
         GesamtZeitLabel.Text = PZeit

@@ -40,7 +40,7 @@ Public Class BuchenTest
                                dialog.WarteMaskedTextBox.Text = "8"
                                dialog.AnzahlMaskedTextBox.Text = "4"
                                dialog.GrundTextBox.Text = "Stau"
-                               gezeigt = {dialog.HausLabel.Text, dialog.SAPNrLabel.Text, dialog.RaumarttLabel.Text,
+                               gezeigt = {dialog.HausLabel.Text, dialog.SAPNrLabel.Text, dialog.RaumartLabel.Text,
                                           dialog.PZeitLabel.Text, dialog.GesamtZeitLabel.Text, dialog.SchnittLabel.Text}
                                dialog.OK_Button.PerformClick()
                            End Sub)
